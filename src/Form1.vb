@@ -29,7 +29,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub StopBUt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StopBut.Click
+    Private Sub StopBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StopBut.Click
         ' If Stopwatch is not runnning, when clicked will reset timeer and erase laps, otherwise execute code below
         If StopWatch.IsRunning = False Then
 

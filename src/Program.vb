@@ -1,4 +1,4 @@
-#Region "Using directives"
+#Region "Imports"
 Imports DevExpress.Skins
 Imports DevExpress.UserSkins
 Imports DevExpress.LookAndFeel
@@ -16,7 +16,7 @@ Friend NotInheritable Class Program
 		Application.SetCompatibleTextRenderingDefault(False)
 
 		' Bonus skins are registered before any skin is chosen or the form is built.
-		DevExpress.UserSkins.BonusSkins.Register()
+		BonusSkins.Register()
 		' Lets the skin also paint form title bars and borders.
 		SkinManager.EnableFormSkins()
 		UserLookAndFeel.Default.SetSkinStyle("DevExpress Style")
